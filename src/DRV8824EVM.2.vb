@@ -3,16 +3,6 @@ Imports System.IO.Ports
 Partial Public Class DRV8824EVM
     Inherits System.Windows.Forms.Form
 
-    'Byte0 MAP
-    Const DISABLE_PWM As Integer = &H0C  'Stops and Disables the PWM
-    Const SET_TMR_OUT As Integer = &H0E  'Sets Up Timer2 Output but also start PWM
-    Const PULSE_TMR As Integer = &H0F  'Pulse DIR and not PWM
-    Const SPI_GPIO As Integer = &H16  'Byte1 Selects each of the GPIO pins.
-    Const STEPPER_START As Integer = &H17  ' Starts pulses at the speed given by Byte1 and Byte2   Byte3 = Acceleration ;  BYTE 4 = Timebase
-    Const STEPPER_STOP As Integer = &H18  ' Stops the pulses  with acceleration rate given by BYTE 3 and  Timebase or Byte 4
-    Const STEPPER_SPEED As Integer = &H19  ' Resets the  Speed with Accel. rate and TB is given by BYTE 3 and TB.
-    Const MOVE_STEPS As Integer = &H1A  ' Accelerate to speed set at STEPPER_START, holds steady and then decelerates to the same speed set in STEPPER_START accel should be re-entered
-
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim myPortNames() As String
@@ -614,7 +604,7 @@ L1:
         ' wrap. For example, 1000 = &H3E8 goes as "3" and "E8".
         txtByte3.Text = Int2Hex((Convert.ToInt64(numNumberSteps.Value) And &HFF00) / 256)
         txtByte4.Text = Int2Hex(Convert.ToInt64(numNumberSteps.Value) And &HFF)
-
+        btnDebugSend_Click_1(sender, e)
     End Sub
 
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
