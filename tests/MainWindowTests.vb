@@ -168,16 +168,6 @@ Public Class MainWindowTests
     End Sub
 
     <Test>
-    Public Sub MicrostepRadioSetsTheModePins()
-        Connect(window)
-        window.trkCurrentControl.Value = 2048
-        window.radEighth.Checked = True
-        Assert.That(Received(), [Is].EqualTo("16 0A 00 00 00"))
-        Assert.That({window.rctMode2.BackColor, window.rctMode1.BackColor, window.rctMode0.BackColor}, [Is].EqualTo({Color.Red, Color.LimeGreen, Color.LimeGreen}))
-        Assert.That(window.lblChoppingCurrent.Text, [Is].EqualTo("1.56"))
-    End Sub
-
-    <Test>
     Public Sub EachMicrostepHasItsModeCodeAndOnlyFullStepScalesTheCurrent()
         Connect(window)
         window.trkCurrentControl.Value = 2048
