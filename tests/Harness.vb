@@ -30,6 +30,7 @@ Friend Module Harness
 
     Friend Sub StopBoard()
         If board IsNot Nothing Then board.Kill()
+        File.Delete(BoardPort)
     End Sub
 
     ''' <summary>
@@ -39,7 +40,7 @@ Friend Module Harness
         If board Is Nothing Then board = StartBoard(BoardPort)
         Dim window As DRV8824EVM = Global.WindowsApplication1.My.MyProject.Forms.DRV8824EVM
         window.Show()
-        Pump(100)
+        Application.DoEvents()
         Return window
     End Function
 
@@ -49,17 +50,6 @@ Friend Module Harness
         Assert.That(window.SerialPort.IsOpen)
         Return window
     End Function
-
-    ''' <summary>
-    ''' Handles the window's events for the given time.
-    ''' </summary>
-    Friend Sub Pump(ByVal milliseconds As Integer)
-        Dim stopAt As Date = Now.AddMilliseconds(milliseconds)
-        Do
-            Application.DoEvents()
-            Thread.Sleep(5)
-        Loop While Now < stopAt
-    End Sub
 
     ''' <summary>
     ''' The next command the board got, handling events until it comes; Nothing after 3 seconds.
@@ -90,8 +80,8 @@ Friend Module Harness
     End Sub
 
     ''' <summary>
-    ''' Runs open, which shows a modal window, and while that window is open hands it to use; closes
-    ''' it if use leaves it open. Returns the window, Nothing if none was shown.
+    ''' Runs open, which shows a modal window, and closes that window at once, or hands it to use,
+    ''' which must close it. Returns the window, Nothing if none was shown.
     ''' </summary>
     Friend Function Modal(ByVal open As Action, Optional ByVal use As Action(Of Form) = Nothing) As Form
         Dim shown As Form = Nothing

@@ -89,6 +89,7 @@ Public Class MainWindowTests
             Assert.That(window.stsComAck.Text, [Is].EqualTo("No Reception From Previous Message"))
         Finally
             silent.Kill()
+            File.Delete(SilentPort)
         End Try
     End Sub
 
