@@ -9,7 +9,7 @@ Partial Public Class DRV8824EVM
         Dim i As Integer
         Dim Com4 As Integer
         ' Com4 stays 0 when COM4 is absent, so the first listed port is selected. With no ports at
-        ' all, setting SelectedIndex to 0 on an empty list raises ArgumentOutOfRangeException.
+        ' all, nothing is selected, and Connect asks for a port.
         myPortNames = SerialPort.GetPortNames()
         For i = 0 To UBound(myPortNames)
             cmbCOMPorts.Items.Add(myPortNames(i))
@@ -17,7 +17,9 @@ Partial Public Class DRV8824EVM
                 Com4 = i
             End If
         Next
-        cmbCOMPorts.SelectedIndex = Com4
+        If cmbCOMPorts.Items.Count > 0 Then
+            cmbCOMPorts.SelectedIndex = Com4
+        End If
 
         InitComplete = True
         CommError = False
@@ -66,8 +68,8 @@ Partial Public Class DRV8824EVM
     Private Sub btnDebugSend_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDebugSend.Click
         Dim Cnt As Integer
         ' Every box is read as hex, so plain decimals written into them elsewhere only mean the
-        ' same below 10. Parsing runs before any On Error line, so a bad or over-FF entry is not
-        ' caught by L0 or L1.
+        ' same below 10. A bad, empty or over-FF entry lands at L2 and nothing is sent.
+        On Error GoTo L2
         newMsg(0) = Convert.ToByte(Convert.ToInt32(txtByte0.Text.ToString, 16))
         newMsg(1) = Convert.ToByte(Convert.ToInt32(txtByte1.Text.ToString, 16))
         newMsg(2) = Convert.ToByte(Convert.ToInt32(txtByte2.Text.ToString, 16))
@@ -77,9 +79,12 @@ Partial Public Class DRV8824EVM
         On Error GoTo L0
         SerialPort.Write(newMsg, 0, 5)
         On Error GoTo L1
-        ' Expects a three-byte acknowledgement for every five-byte command. Any error raised by
-        ' Read lands at L1.
-        SerialPort.Read(buffer, 0, 3)
+        ' Expects a three-byte acknowledgement for every five-byte command, which may come in
+        ' pieces. Any error raised by Read, such as its timeout, lands at L1.
+        Cnt = SerialPort.Read(buffer, 0, 3)
+        Do While Cnt < 3
+            Cnt += SerialPort.Read(buffer, Cnt, 3 - Cnt)
+        Loop
         stsComAck.Text = ""
         For Cnt = 0 To 2
             ' Bytes are shown without zero padding: &H0A appears as "A - ".
@@ -92,6 +97,9 @@ L0:
         Exit Sub
 L1:
         stsComAck.Text = "No Reception From Previous Message"
+        Exit Sub
+L2:
+        MsgBox(Err.Description)
     End Sub
 
     ''' <summary>

@@ -70,6 +70,34 @@ Friend Module Harness
         Loop
     End Sub
 
+    <DllImport("libc", SetLastError:=True)>
+    Private Function unshare(ByVal flags As Integer) As Integer
+    End Function
+
+    <DllImport("libc", SetLastError:=True)>
+    Private Function mount(ByVal source As String, ByVal target As String, ByVal type As String, ByVal flags As Integer, ByVal data As IntPtr) As Integer
+    End Function
+
+    <DllImport("libc", SetLastError:=True)>
+    Private Function setns(ByVal fd As IntPtr, ByVal type As Integer) As Integer
+    End Function
+
+    ''' <summary>
+    ''' Runs use on this thread as on a machine with no serial port: in a mount namespace of its
+    ''' own, whose /dev is empty. The thread goes back to the machine's namespace after.
+    ''' </summary>
+    Friend Sub WithNoSerialPorts(ByVal use As Action)
+        Const CLONE_NEWNS As Integer = &H20000, MS_REC As Integer = &H4000, MS_PRIVATE As Integer = &H40000
+        Using machine As FileStream = File.OpenRead("/proc/thread-self/ns/mnt")
+            Try
+                Assert.That(unshare(CLONE_NEWNS) = 0 AndAlso mount("none", "/", Nothing, MS_REC Or MS_PRIVATE, IntPtr.Zero) = 0 AndAlso mount("none", "/dev", "tmpfs", 0, IntPtr.Zero) = 0, "No mount namespace: error " & Marshal.GetLastWin32Error())
+                use()
+            Finally
+                setns(machine.SafeFileHandle.DangerousGetHandle(), CLONE_NEWNS)
+            End Try
+        End Using
+    End Sub
+
     Friend Sub Click(ByVal control As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {EventArgs.Empty})
     End Sub

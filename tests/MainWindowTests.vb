@@ -35,6 +35,16 @@ Public Class MainWindowTests
     End Sub
 
     <Test>
+    Public Sub StartWithNoSerialPortOpensTheWindowWithNoneChosen()
+        window.Close()
+        Assert.That(Modal(Sub() WithNoSerialPorts(Sub() window = ShowMainWindow())), [Is].Null)
+        Assert.That(window.Visible)
+        Assert.That(window.cmbCOMPorts.Items, [Is].Empty)
+        Assert.That(Modal(AddressOf window.ConnectToolStripMenuItem.PerformClick), [Is].Not.Null)
+        Assert.That(window.ConnectToolStripMenuItem.Text, [Is].EqualTo("Connect"))
+    End Sub
+
+    <Test>
     Public Sub ConnectOpensThePortAndDisconnectClosesIt()
         Connect(window)
         Assert.That(window.ConnectToolStripMenuItem.Text, [Is].EqualTo("Disconnect"))
