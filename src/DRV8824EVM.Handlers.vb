@@ -107,8 +107,8 @@ L2:
     ''' "FFFFFFFF"), which the byte conversion in btnDebugSend_Click_1 rejects, so callers must pass
     ''' 0 to 255.
     ''' </summary>
-    Function Int2Hex(ByVal Integrus As Integer) As String
-        Return Integrus.ToString("X")
+    Function Int2Hex(ByVal Value As Integer) As String
+        Return Value.ToString("X")
 
     End Function
 
