@@ -566,26 +566,26 @@ L2:
     End Sub
 
     Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
-        Dim Dir As Boolean
-        Dim Decay As Boolean
-        Dim nEnable As Boolean
+        Dim Mode0 As Boolean
+        Dim Mode1 As Boolean
+        Dim Mode2 As Boolean
         Dim GPIO3_Byte As Integer
         Timer4.Enabled = False
 
         If rctMode0.BackColor = Color.LimeGreen Then
-            Dir = True
+            Mode0 = True
         Else
-            Dir = False
+            Mode0 = False
         End If
         If rctMode1.BackColor = Color.LimeGreen Then
-            Decay = True
+            Mode1 = True
         Else
-            Decay = False
+            Mode1 = False
         End If
         If rctMode2.BackColor = Color.LimeGreen Then
-            nEnable = True
+            Mode2 = True
         Else
-            nEnable = False
+            Mode2 = False
         End If
 
         ' Byte 1 carries the three mode pins. Bytes 2 to 4 are zero.
@@ -594,7 +594,7 @@ L2:
         ' Same True = -1 trick: rctMode2 is bit 0, rctMode1 bit 1, rctMode0 bit 3. For example,
         ' eighth step (rctMode1 and rctMode0 green) gives 2 + 8 = 10, sent as "A". Thirty-second
         ' (all green) gives 11, sent as "B".
-        GPIO3_Byte = -GPIO3_Byte - (nEnable * 1) - (Decay * 2) - (Dir * 8)
+        GPIO3_Byte = -GPIO3_Byte - (Mode2 * 1) - (Mode1 * 2) - (Mode0 * 8)
         txtByte1.Text = Int2Hex(GPIO3_Byte)
         txtByte2.Text = 0  'Update GPIO byte 1 and byte 0
         txtByte3.Text = 0
