@@ -473,8 +473,7 @@ L2:
         Else
             lblChoppingCurrent.Text = Math.Round((trkCurrentControl.Value / 4095) * 2.5 / (RSENSE * 8) * 1000, 2)
         End If
-        ' A decimal 5 is the same in hex, so the box still parses as opcode 5.
-        txtByte0.Text = 5
+        txtByte0.Text = Int2Hex(DAC0_UPDATE)
         txtByte1.Text = Int2Hex(1)
         txtByte2.Text = Int2Hex(&H40)
         ' The track value goes as a 16-bit big-endian pair in bytes 3 and 4. For example, 2048 =
@@ -551,9 +550,9 @@ L2:
             nReset = False
         End If
 
-        ' Opcode 3 carries the nDir, decay, nReset and nSleep pins in byte 1. Bytes 2 to 4 are
+        ' WRITE_GPIO carries the nDir, decay, nReset and nSleep pins in byte 1. Bytes 2 to 4 are
         ' zero.
-        txtByte0.Text = Int2Hex(3)
+        txtByte0.Text = Int2Hex(WRITE_GPIO)
         ' VB converts True to -1, so subtracting each flag times its weight adds that bit. Decay
         ' is bit 1, Dir bit 4, nReset bit 6, nSleep bit 7. For example, Dir and nSleep green with
         ' the rest red gives 16 + 128 = 144, sent as "90".
