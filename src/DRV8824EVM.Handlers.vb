@@ -70,11 +70,11 @@ Partial Public Class DRV8824EVM
         ' Every box is read as hex, so plain decimals written into them elsewhere only mean the
         ' same below 10. A bad, empty or over-FF entry lands at L2 and nothing is sent.
         On Error GoTo L2
-        newMsg(0) = Convert.ToByte(Convert.ToInt32(txtByte0.Text.ToString, 16))
-        newMsg(1) = Convert.ToByte(Convert.ToInt32(txtByte1.Text.ToString, 16))
-        newMsg(2) = Convert.ToByte(Convert.ToInt32(txtByte2.Text.ToString, 16))
-        newMsg(3) = Convert.ToByte(Convert.ToInt32(txtByte3.Text.ToString, 16))
-        newMsg(4) = Convert.ToByte(Convert.ToInt32(txtByte4.Text.ToString, 16))
+        newMsg(0) = Convert.ToByte(Convert.ToInt32(txtByte0.Text, 16))
+        newMsg(1) = Convert.ToByte(Convert.ToInt32(txtByte1.Text, 16))
+        newMsg(2) = Convert.ToByte(Convert.ToInt32(txtByte2.Text, 16))
+        newMsg(3) = Convert.ToByte(Convert.ToInt32(txtByte3.Text, 16))
+        newMsg(4) = Convert.ToByte(Convert.ToInt32(txtByte4.Text, 16))
         ' Any failure in Write is reported as no open port and sets CommError.
         On Error GoTo L0
         SerialPort.Write(newMsg, 0, 5)
